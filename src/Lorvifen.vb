@@ -237,7 +237,7 @@ Public Class Lorvifen
             If FromCityName <> "" Then
                 If FromPinCode <> "" Then
                     ' The city line ends with ". " and no line break, so the phone number follows
-                    ' on the same line; without a phone, AppendLine closes the line instead.
+                    ' on the same line; AppendLine then closes the line, with or without a phone.
                     ' Example: "City - 100001. Phone : 12345". The TIN line ends with a break, but
                     ' CST comes last and has none.
                     strFromStoreAddress.Append(FromCityName & " - " & FromPinCode & ". ")
@@ -248,9 +248,8 @@ Public Class Lorvifen
             Helper = "34"
             If FromSLLocation <> "" Then
                 strFromStoreAddress.Append(Trim("Phone : " & FromSLLocation))
-            Else
-                strFromStoreAddress.AppendLine()
             End If
+            strFromStoreAddress.AppendLine()
 
             Helper = "35"
             If FromTinNumber <> "" Then
@@ -355,7 +354,7 @@ Public Class Lorvifen
             TransPrecision = GetPrecision4Trans()
             ReportPrecision = GetPrecision4Reports()
             xtraReportTI.DataSource = dtImagePaths
-            xtraReportTI.DataMember = "Product"
+            xtraReportTI.DataMember = "Products"
 
 
             ' MRP, rate and amount use the report precision format string; serial number, article,

@@ -17,7 +17,7 @@ Public Class WebForm1
                 .TransactionDate = "2017-04-12 00:00:00.000"
                 .TransactionNumber = 2
                 .TransactionSeries = "TI"
-                .FromStoreCode = 6
+                CType(Form, Lorvifen).FromStoreCode = 6
                 .Mode = ViewState("Mode")
                 .Type = ViewState("Type")
                 ' If anything above throws, no report is assigned and the message stays only in
