@@ -27,14 +27,13 @@ Namespace Global.Fennoren.Web.Util4TIPrint
         ''' by these procedures.
         ''' </summary>
         Public Sub GetResult(ByVal con As DbConnection, ByVal params As Hashtable, ByVal procedureName As String, ByVal isXml As Boolean, ByVal trans As DbTransaction, ByVal ds As DataSet, ByVal outputValues As Hashtable, ByVal session As Object)
-            Using cmd As DbCommand = NewProcedureCommand(con, procedureName, params, trans)
-                If isXml Then
-                    ds.ReadXml(New StringReader(Convert.ToString(cmd.ExecuteScalar())))
-                Else
-                    Using reader As DbDataReader = cmd.ExecuteReader()
-                        ds.Load(reader, LoadOption.OverwriteChanges, procedureName)
-                    End Using
-                End If
+            If isXml Then
+                ds.ReadXml(New StringReader(GetProcedureText(con, procedureName, params, trans)))
+                Return
+            End If
+            Using cmd As DbCommand = NewProcedureCommand(con, procedureName, params, trans),
+                  reader As DbDataReader = cmd.ExecuteReader()
+                ds.Load(reader, LoadOption.OverwriteChanges, procedureName)
             End Using
         End Sub
 
