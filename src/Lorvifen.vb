@@ -31,7 +31,8 @@ Public Class Lorvifen
         Try
             Helper = "1"
             Con = GetConnection()
-            ' An already open connection is used as it is; otherwise it is opened here.
+            ' An already open connection is used as it is; otherwise it is opened here. It is
+            ' closed once the print is made or fails.
             If Con.State <> ConnectionState.Open Then
                 Con.Open()
             End If
@@ -398,6 +399,8 @@ Public Class Lorvifen
             Return xtraReportTI
         Catch ex As Exception
             Throw New ApplicationException("Error At: " & Helper & "       Error : " & ex.Message)
+        Finally
+            If Con IsNot Nothing Then Con.Close()
         End Try
     End Function
 

@@ -20,12 +20,12 @@ Public Class WebForm1
                 CType(Form, Lorvifen).FromStoreCode = 6
                 .Mode = ViewState("Mode")
                 .Type = ViewState("Type")
-                ' If anything above throws, no report is assigned and the message stays only in
-                ' ErrMsg.
+                ' If anything above throws, no report is assigned and the page shows ErrMsg.
                 rptViewer.Report = .CreatePrint
             End With
         Catch ex As Exception
             ErrMsg = ex.Message
+            frmPrint.Controls.Add(New System.Web.UI.LiteralControl(Server.HtmlEncode(ErrMsg)))
         End Try
     End Sub
 

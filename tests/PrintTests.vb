@@ -11,7 +11,9 @@ Public Class PrintTests
 
     <Fact>
     Public Sub PrintsTheTransferInOfSeveralItemsAtAStoreWithACommission()
+        Dim held As Integer = Site.Runner.HeldConnections()
         Dim report = Site.Runner.Print(3, #4/12/2017#, "TI", 2, 6)
+        Assert.Equal(held, Site.Runner.HeldConnections())
 
         Assert.Equal("Lorvifen Fashions", report.lblFromStoreName.Text)
         Assert.Equal("12 Park Street" & vbCrLf & "Second Floor" & vbCrLf & "Kolkata - 700016. Phone : 033-22290011" & Environment.NewLine &
@@ -66,8 +68,10 @@ Public Class PrintTests
 
     <Fact>
     Public Sub FailsAtTheStepThatFails()
+        Dim held As Integer = Site.Runner.HeldConnections()
         Dim unknownTransfer = Assert.Throws(Of ApplicationException)(Sub() Site.Runner.Print(3, #4/12/2017#, "TI", 99, 6))
         Assert.StartsWith("Error At: 39 ", unknownTransfer.Message)
+        Assert.Equal(held, Site.Runner.HeldConnections())
 
         Dim unknownStore = Assert.Throws(Of ApplicationException)(Sub() Site.Runner.Print(99, #4/12/2017#, "TI", 2, 6))
         Assert.StartsWith("Error At: 2 ", unknownStore.Message)

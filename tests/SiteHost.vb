@@ -75,6 +75,22 @@ Public Class Runner
     End Function
 
     ''' <summary>
+    ''' How many other connections the database holds once this site's pool has closed its idle
+    ''' ones (a closed backend leaves within moments).
+    ''' </summary>
+    Public Function HeldConnections() As Integer
+        Npgsql.NpgsqlConnection.ClearAllPools()
+        Threading.Thread.Sleep(200)
+        Using con = Fennoren.Web.Util4TIPrint.GetConnection()
+            con.Open()
+            Using cmd = con.CreateCommand()
+                cmd.CommandText = "SELECT count(*) FROM pg_stat_activity WHERE datname = current_database() AND pid <> pg_backend_pid()"
+                Return CInt(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
     ''' Runs SQL on the site's database (test rows).
     ''' </summary>
     Public Sub Execute(ByVal sql As String)
