@@ -83,10 +83,7 @@ Public Class Runner
         Threading.Thread.Sleep(200)
         Using con = Fennoren.Web.Util4TIPrint.GetConnection()
             con.Open()
-            Using cmd = con.CreateCommand()
-                cmd.CommandText = "SELECT count(*) FROM pg_stat_activity WHERE datname = current_database() AND pid <> pg_backend_pid()"
-                Return CInt(cmd.ExecuteScalar())
-            End Using
+            Return CInt(Fennoren.Web.Util4TIPrint.GetText(con, Nothing, "SELECT count(*) FROM pg_stat_activity WHERE datname = current_database() AND pid <> pg_backend_pid()"))
         End Using
     End Function
 
