@@ -81,7 +81,7 @@ Public Class Lorvifen
             ' The "From" block is filled from Print_StoreCode, the store the print is made for;
             ' the "To" block uses Print_ToStoreCode.
             Dim strFromStoreDetails As String = GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_StoreCode)
-            Dim FromAddress1, FromAddress2, FromAddress3, FromSLLocation, FromStoreBrand, FromStoreName, FromTinNumber, FromCSTNumber, FromCityName, FromPinCode As String
+            Dim FromAddress1, FromAddress2, FromAddress3, FromLandLine, FromStoreBrand, FromStoreName, FromTinNumber, FromCSTNumber, FromCityName, FromPinCode As String
             Dim xmlStoreDoc As System.Xml.XmlDocument
             Dim xmlStoreElement As Xml.XmlNode
             Helper = "10"
@@ -105,7 +105,7 @@ Public Class Lorvifen
             FromAddress1 = xmlStoreElement.Attributes("Address1").Value
             FromAddress2 = xmlStoreElement.Attributes("Address2").Value
             FromAddress3 = xmlStoreElement.Attributes("Address3").Value
-            FromSLLocation = xmlStoreElement.Attributes("LandLine").Value
+            FromLandLine = xmlStoreElement.Attributes("LandLine").Value
             ClientName = Fennoren.Shopaid.Data4Sql.Setup.GetClientName(Con)
             FromStoreBrand = xmlStoreElement.Attributes("StoreBrandName").Value
             FromStoreName = xmlStoreElement.Attributes("StoreName").Value
@@ -247,8 +247,8 @@ Public Class Lorvifen
                 End If
             End If
             Helper = "34"
-            If FromSLLocation <> "" Then
-                strFromStoreAddress.Append(Trim("Phone : " & FromSLLocation))
+            If FromLandLine <> "" Then
+                strFromStoreAddress.Append(Trim("Phone : " & FromLandLine))
             End If
             strFromStoreAddress.AppendLine()
 
@@ -303,7 +303,7 @@ Public Class Lorvifen
 
             Helper = "43"
 
-            Dim dtImagePaths As DataSet = New DataSet
+            Dim dsProducts As DataSet = New DataSet
             Dim ht As New Hashtable
             ht.Add("gDate", Print_TransactionDate)
             ht.Add("gNumber", Print_TransactionNumber)
@@ -311,16 +311,16 @@ Public Class Lorvifen
             ht.Add("SCode", Print_StoreCode)
             ht.Add("FSCode", Print_ToStoreCode)
             ht.Add("Mode", 1)
-            GetResult(Con, ht, "ssp_TransferInCopyDetailXML", True, Nothing, dtImagePaths, Nothing, Nothing)
+            GetResult(Con, ht, "ssp_TransferInCopyDetailXML", True, Nothing, dsProducts, Nothing, Nothing)
 
             Dim siNo As Integer = 0
             Dim SiNoCol As New DataColumn("SiNo", System.Type.GetType("System.Int32"))
             Dim amtCol As New DataColumn("Amount", System.Type.GetType("System.Decimal"))
             Dim rateCol As New DataColumn("RateWithCommission", System.Type.GetType("System.Decimal"))
-            dtImagePaths.Tables(0).Columns.Add(SiNoCol)
-            dtImagePaths.Tables(0).Columns.Add(amtCol)
-            dtImagePaths.Tables(0).Columns.Add(rateCol)
-            Dim rowCnt As Integer = dtImagePaths.Tables(0).Rows.Count
+            dsProducts.Tables(0).Columns.Add(SiNoCol)
+            dsProducts.Tables(0).Columns.Add(amtCol)
+            dsProducts.Tables(0).Columns.Add(rateCol)
+            Dim rowCnt As Integer = dsProducts.Tables(0).Rows.Count
             Dim dRow As DataRow
             Dim commisionAmt As Double
             Dim AmtWithComm As Double
@@ -328,7 +328,7 @@ Public Class Lorvifen
             ' Each row's rate is MRP less the store's commission percentage, and the amount is
             ' that rate times the quantity. Example: MRP 500 at 10% gives a commission of 50 and a
             ' rate of 450, and 3 pieces give 1350. A row with an empty MRP makes CDbl throw.
-            For Each dRow In dtImagePaths.Tables(0).Rows
+            For Each dRow In dsProducts.Tables(0).Rows
                 siNo += 1
                 dRow("SiNo") = siNo
                 commisionAmt = CDbl(dRow("MRP")) * commisionPercentage / 100
@@ -342,11 +342,11 @@ Public Class Lorvifen
             ' Moving it earlier would make CDbl fail on their empty MRP. Fewer than 15 rows are
             ' topped up with empty rows so the table prints at a fixed length; 15 or more rows are
             ' left as they are.
-            Dim cntrows As Double = dtImagePaths.Tables(0).Rows.Count
+            Dim cntrows As Double = dsProducts.Tables(0).Rows.Count
             If cntrows < 15 Then
                 For i As Integer = 1 To 15 - cntrows
-                    Dim dr As DataRow = dtImagePaths.Tables(0).NewRow
-                    dtImagePaths.Tables(0).Rows.Add(dr)
+                    Dim dr As DataRow = dsProducts.Tables(0).NewRow
+                    dsProducts.Tables(0).Rows.Add(dr)
                 Next
             End If
 
@@ -354,19 +354,19 @@ Public Class Lorvifen
             Dim ReportPrecision As String
             TransPrecision = GetPrecision4Trans()
             ReportPrecision = GetPrecision4Reports()
-            xtraReportTI.DataSource = dtImagePaths
+            xtraReportTI.DataSource = dsProducts
             xtraReportTI.DataMember = "Products"
 
 
             ' MRP, rate and amount use the report precision format string; serial number, article,
             ' size and quantity are bound unformatted.
-            xtraReportTI.cellSNo.DataBindings.Add("Text", dtImagePaths, "Products.SiNo")
-            xtraReportTI.cellArticle.DataBindings.Add("Text", dtImagePaths, "Products.AlternateProductCodes")
-            xtraReportTI.cellMRP.DataBindings.Add("Text", dtImagePaths, "Products.MRP", ReportPrecision)
-            xtraReportTI.cellSizeDetails.DataBindings.Add("Text", dtImagePaths, "Products.SizeDetails")
-            xtraReportTI.cellQty.DataBindings.Add("Text", dtImagePaths, "Products.Quantity")
-            xtraReportTI.cellRate.DataBindings.Add("Text", dtImagePaths, "Products.RateWithCommission", ReportPrecision)
-            xtraReportTI.cellAmount.DataBindings.Add("Text", dtImagePaths, "Products.Amount", ReportPrecision)
+            xtraReportTI.cellSNo.DataBindings.Add("Text", dsProducts, "Products.SiNo")
+            xtraReportTI.cellArticle.DataBindings.Add("Text", dsProducts, "Products.AlternateProductCodes")
+            xtraReportTI.cellMRP.DataBindings.Add("Text", dsProducts, "Products.MRP", ReportPrecision)
+            xtraReportTI.cellSizeDetails.DataBindings.Add("Text", dsProducts, "Products.SizeDetails")
+            xtraReportTI.cellQty.DataBindings.Add("Text", dsProducts, "Products.Quantity")
+            xtraReportTI.cellRate.DataBindings.Add("Text", dsProducts, "Products.RateWithCommission", ReportPrecision)
+            xtraReportTI.cellAmount.DataBindings.Add("Text", dsProducts, "Products.Amount", ReportPrecision)
 
             xtraReportTI.cellTotalQty.Text = totalQty
             ' "Fixed" prints at least one integer digit and two decimals, so 1350 becomes
@@ -551,8 +551,8 @@ Public Class Lorvifen
             If timeDiff = "" Then
                 Throw New ApplicationException("TimeDiff Setting is not available in Session")
             ElseIf timeDiff.IndexOf("+") > -1 Or timeDiff.IndexOf("-") > -1 Then
-                Dim Version As String = Microsoft.VisualBasic.Left(timeDiff, 1)
-                Select Case Version
+                Dim Sign As String = Microsoft.VisualBasic.Left(timeDiff, 1)
+                Select Case Sign
                     Case "+"
                         timeDiff = Replace(timeDiff, "+", "", 1, -1)
                         adjustedDate = DateAdd(DateInterval.Minute, Val(timeDiff), System.DateTime.Now)
