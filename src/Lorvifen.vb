@@ -22,24 +22,24 @@ Public Class Lorvifen
 
 
     ''' <summary>
-    ''' Helper holds a marker for the last step reached. Any failure is rethrown as an
+    ''' StepMarker holds a marker for the last step reached. Any failure is rethrown as an
     ''' ApplicationException whose message carries that marker and the original message, so keep
     ''' markers unique when adding steps.
     ''' </summary>
     Function CreatePrint() As Object Implements ITIPrint.CreatePrint
-        Dim Helper As String = ""
+        Dim StepMarker As String = ""
         Try
-            Helper = "1"
+            StepMarker = "1"
             Con = GetConnection()
             ' An already open connection is used as it is; otherwise it is opened here. It is
             ' closed once the print is made or fails.
             If Con.State <> ConnectionState.Open Then
                 Con.Open()
             End If
-            Helper = "2"
+            StepMarker = "2"
 
             Dim Store As New Fennoren.Shopaid.Data4Sql.Store("StoreCode=" & Print_StoreCode, Con)
-            Helper = "3"
+            StepMarker = "3"
             Dim precisionFnc As String = GetPrecision4FormatFnc(Store.Precision)
             Dim precisionQty As String = Fennoren.Web.Help.Helper.GetPrecision4XtraReportQty(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
 
@@ -47,7 +47,7 @@ Public Class Lorvifen
             Dim TransactionSeriesAndNumber As String = Print_TransactionSeries & Print_TransactionNumber
             Dim ToStoreCode As Integer = Print_StoreCode
 
-            Helper = "4"
+            StepMarker = "4"
             Dim HdrDetails As New Hashtable
             Dim DtlDetails As New Hashtable
             ' The header table keys the date as "FDate", while the detail tables use "gDate". Each
@@ -58,22 +58,22 @@ Public Class Lorvifen
             HdrDetails.Add("SCode", Print_StoreCode)
             HdrDetails.Add("FSCode", Print_ToStoreCode)
 
-            Helper = "5"
+            StepMarker = "5"
             Dim XMLHeader As String = TIPrintHelper.GetTransferInCopyHeader4Print(Con, HdrDetails)
 
-            Helper = "6"
+            StepMarker = "6"
             DtlDetails.Add("gDate", Print_TransactionDate)
             DtlDetails.Add("gNumber", Print_TransactionNumber)
             DtlDetails.Add("gSeries", Print_TransactionSeries)
             DtlDetails.Add("SCode", Print_StoreCode)
             DtlDetails.Add("FSCode", Print_ToStoreCode)
 
-            Helper = "7"
+            StepMarker = "7"
             Dim XMLDetail As String = TIPrintHelper.GetTransferInCopyDetail4Print(Con, DtlDetails, 0, "0.00")
-            Helper = "8"
+            StepMarker = "8"
 
             Dim temp As String = XMLDetail
-            Helper = "9"
+            StepMarker = "9"
             Dim StoreObj As New Fennoren.Shopaid.Data4Sql.Store("StoreCode=" & Print_StoreCode, Con)
             ' The commission percentage is read once and applied to every item row below.
             Dim commisionPercentage As Double = StoreObj.CommissionPercentage
@@ -84,7 +84,7 @@ Public Class Lorvifen
             Dim FromAddress1, FromAddress2, FromAddress3, FromLandLine, FromStoreBrand, FromStoreName, FromTinNumber, FromCSTNumber, FromCityName, FromPinCode As String
             Dim xmlStoreDoc As System.Xml.XmlDocument
             Dim xmlStoreElement As Xml.XmlNode
-            Helper = "10"
+            StepMarker = "10"
             ' The procedure's result is treated as XML only if it contains a StoreDetails element.
             ' Any other text is thrown as the error message, together with the procedure name.
             If strFromStoreDetails.Contains("<StoreDetails>") Then
@@ -96,12 +96,12 @@ Public Class Lorvifen
             Else
                 Throw New ApplicationException(strFromStoreDetails & "-" & "ssp_GetStoreDetails4PrintOut")
             End If
-            Helper = "11"
+            StepMarker = "11"
             ' SelectSingleNode gives Nothing when the result has no Store element, and a missing
             ' attribute also gives Nothing. Every attribute read below must therefore be present,
             ' even if empty, or the step fails at marker 12.
             xmlStoreElement = xmlStoreDoc.SelectSingleNode("//StoreDetails/Store")
-            Helper = "12"
+            StepMarker = "12"
             FromAddress1 = xmlStoreElement.Attributes("Address1").Value
             FromAddress2 = xmlStoreElement.Attributes("Address2").Value
             FromAddress3 = xmlStoreElement.Attributes("Address3").Value
@@ -113,14 +113,14 @@ Public Class Lorvifen
             FromCSTNumber = xmlStoreElement.Attributes("CSTNumber").Value
             FromCityName = xmlStoreElement.Attributes("CityName").Value
             FromPinCode = xmlStoreElement.Attributes("Pincode").Value
-            Helper = "13"
+            StepMarker = "13"
 
             Dim strToStoreDetails As String = GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_ToStoreCode)
             Dim ToAddress1, ToAddress2, ToAddress3, ToStoreName, ToTINNumber, ToCSTNumber, ToLandLine, ToStoreBrandName, ToCityName, ToPinCode As String
 
             Dim xmlStoreDocTo As System.Xml.XmlDocument
             Dim xmlStoreElementTo As Xml.XmlNode
-            Helper = "14"
+            StepMarker = "14"
             If strToStoreDetails.Contains("<StoreDetails>") Then
                 xmlStoreDocTo = New Xml.XmlDocument
                 xmlStoreDocTo.XmlResolver = Nothing
@@ -128,9 +128,9 @@ Public Class Lorvifen
             Else
                 Throw New ApplicationException(strToStoreDetails & "-" & "ssp_GetStoreDetails4PrintOut")
             End If
-            Helper = "15"
+            StepMarker = "15"
             xmlStoreElementTo = xmlStoreDocTo.SelectSingleNode("//StoreDetails/Store")
-            Helper = "16"
+            StepMarker = "16"
             ToAddress1 = xmlStoreElementTo.Attributes("Address1").Value
             ToAddress2 = xmlStoreElementTo.Attributes("Address2").Value
             ToAddress3 = xmlStoreElementTo.Attributes("Address3").Value
@@ -141,25 +141,25 @@ Public Class Lorvifen
             ToStoreBrandName = xmlStoreElementTo.Attributes("StoreBrandName").Value
             ToCityName = xmlStoreElementTo.Attributes("CityName").Value
             ToPinCode = xmlStoreElementTo.Attributes("Pincode").Value
-            Helper = "17"
+            StepMarker = "17"
             Dim XMLHeaderDoc As New Xml.XmlDocument
             XMLHeaderDoc.XmlResolver = Nothing
             XMLHeaderDoc.LoadXml(XMLHeader)
-            Helper = "18"
+            StepMarker = "18"
             Dim XMLHeaderElement As Xml.XmlNode
 
             XMLHeaderElement = XMLHeaderDoc.DocumentElement.SelectSingleNode("//TransferInCopy/TransferIn")
 
             Dim Terms As String
-            Helper = "19"
+            StepMarker = "19"
             Terms = Fennoren.Web.Help.Helper.GetOptionValue(1, 27, Print_StoreCode, Con, Nothing)
-            Helper = "20"
+            StepMarker = "20"
             Dim xtraReportTI As New RTIPrint4Lorvifen()
-            Helper = "21"
+            StepMarker = "21"
             xtraReportTI.Parameters("Precision").Value = precisionFnc
-            Helper = "22"
+            StepMarker = "22"
             Dim strToStoreAddress As New StringBuilder
-            Helper = "23"
+            StepMarker = "23"
             ' The receiving store falls back to its own store name when no brand is set, whereas
             ' the sending side falls back to the client name.
             If ToStoreBrandName <> "" Then
@@ -174,12 +174,12 @@ Public Class Lorvifen
             If ToAddress1 <> "" Then
                 xtraReportTI.lblToAddress1.Text = ToAddress1
             End If
-            Helper = "24"
+            StepMarker = "24"
             If ToAddress2 <> "" Then
                 strToStoreAddress.Append(ToAddress2)
                 strToStoreAddress.Append(vbCrLf)
             End If
-            Helper = "25"
+            StepMarker = "25"
             If ToAddress3 <> "" Then
                 strToStoreAddress.Append(ToAddress3)
                 strToStoreAddress.Append(vbCrLf)
@@ -193,29 +193,29 @@ Public Class Lorvifen
                     strToStoreAddress.Append(vbCrLf)
                 End If
             End If
-            Helper = "25.1"
+            StepMarker = "25.1"
             xtraReportTI.lblToAddress2.Text = strToStoreAddress.ToString
-            Helper = "26"
+            StepMarker = "26"
 
             If ToLandLine <> "" Then
                 xtraReportTI.lblToStorePhone.Text = ToLandLine
             End If
-            Helper = "27"
+            StepMarker = "27"
             If ToTINNumber <> "" Then
                 xtraReportTI.lblToStoreTin.Text = ToTINNumber
             End If
-            Helper = "28"
+            StepMarker = "28"
             If ToCSTNumber <> "" Then
                 xtraReportTI.lblToStoreCST.Text = ToCSTNumber
             End If
-            Helper = "29"
+            StepMarker = "29"
 
 
-            Helper = "30"
+            StepMarker = "30"
 
 
             Dim strFromStoreAddress As New StringBuilder
-            Helper = "31"
+            StepMarker = "31"
             If FromStoreBrand <> "" Then
                 xtraReportTI.lblFromStoreName.Text = FromStoreBrand
             Else
@@ -225,12 +225,12 @@ Public Class Lorvifen
                 strFromStoreAddress.Append(FromAddress1)
                 strFromStoreAddress.Append(vbCrLf)
             End If
-            Helper = "32"
+            StepMarker = "32"
             If FromAddress2 <> "" Then
                 strFromStoreAddress.Append(FromAddress2)
                 strFromStoreAddress.Append(vbCrLf)
             End If
-            Helper = "33"
+            StepMarker = "33"
             If FromAddress3 <> "" Then
                 strFromStoreAddress.Append(FromAddress3)
                 strFromStoreAddress.Append(vbCrLf)
@@ -246,25 +246,25 @@ Public Class Lorvifen
                     strFromStoreAddress.Append(FromCityName & ". ")
                 End If
             End If
-            Helper = "34"
+            StepMarker = "34"
             If FromLandLine <> "" Then
                 strFromStoreAddress.Append(Trim("Phone : " & FromLandLine))
             End If
             strFromStoreAddress.AppendLine()
 
-            Helper = "35"
+            StepMarker = "35"
             If FromTinNumber <> "" Then
                 strFromStoreAddress.Append(Trim("VAT TIN Number : " & FromTinNumber))
                 strFromStoreAddress.AppendLine()
             End If
-            Helper = "36"
+            StepMarker = "36"
             If FromCSTNumber <> "" Then
                 strFromStoreAddress.Append(Trim("CST TIN Number  : " & FromCSTNumber))
             End If
 
-            Helper = "37"
+            StepMarker = "37"
             xtraReportTI.lblFromStoreDetails.Text = strFromStoreAddress.ToString
-            Helper = "38"
+            StepMarker = "38"
             Dim ConsigneeDetails As New StringBuilder
             If FromAddress1 <> "" Then
                 ConsigneeDetails.Append(FromAddress1 & ",")
@@ -283,7 +283,7 @@ Public Class Lorvifen
                 End If
             End If
 
-            Helper = "39"
+            StepMarker = "39"
             ' The transfer-in header must carry IndentNumber and IndentDate; a missing node or
             ' attribute fails at marker 39.
             xtraReportTI.lblOrderNo.Text = XMLHeaderElement.Attributes("IndentNumber").Value
@@ -292,16 +292,16 @@ Public Class Lorvifen
             xtraReportTI.lblInvoiceDate.Text = Format(Print_TransactionDate, "dd/MM/yy")
             xtraReportTI.lblInvoiceNo.Text = Print_TransactionSeries & Print_TransactionNumber
 
-            Helper = "40"
+            StepMarker = "40"
 
             Dim datasetDetails As New System.Data.DataSet("ProductDetail")
-            Helper = "41"
+            StepMarker = "41"
             Dim xmlStringReader As New StringReader(XMLDetail)
-            Helper = "42"
+            StepMarker = "42"
 
             datasetDetails.ReadXml(xmlStringReader)
 
-            Helper = "43"
+            StepMarker = "43"
 
             Dim dsProducts As DataSet = New DataSet
             Dim ht As New Hashtable
@@ -374,9 +374,9 @@ Public Class Lorvifen
             ' agree.
             xtraReportTI.cellTotAmt.Text = Format(AmtWithComm, "Fixed")
 
-            Helper = "44"
+            StepMarker = "44"
             xtraReportTI.lblGrandTotal.Text = Format(AmtWithComm, "Fixed")
-            Helper = "45"
+            StepMarker = "45"
             xtraReportTI.lblAmtWrds.Text = "Amount In Words : " & Fennoren.Web.Help.Helper.AmountInWords(Val(AmtWithComm))
 
             ' A store-specific "<StoreCode>.rtf" under the client's Terms folder takes precedence
@@ -398,7 +398,7 @@ Public Class Lorvifen
             End If
             Return xtraReportTI
         Catch ex As Exception
-            Throw New ApplicationException("Error At: " & Helper & "       Error : " & ex.Message)
+            Throw New ApplicationException("Error At: " & StepMarker & "       Error : " & ex.Message)
         Finally
             If Con IsNot Nothing Then Con.Close()
         End Try
