@@ -44,9 +44,6 @@ Public Class Lorvifen
             Dim precisionQty As String = Fennoren.Web.Help.Helper.GetPrecision4XtraReportQty(Con, False, Print_StoreCode, False, Nothing, False, Nothing)
 
 
-            Dim TransactionSeriesAndNumber As String = Print_TransactionSeries & Print_TransactionNumber
-            Dim ToStoreCode As Integer = Print_StoreCode
-
             StepMarker = "4"
             Dim HdrDetails As New Hashtable
             Dim DtlDetails As New Hashtable
@@ -72,7 +69,6 @@ Public Class Lorvifen
             Dim XMLDetail As String = TIPrintHelper.GetTransferInCopyDetail4Print(Con, DtlDetails, 0, "0.00")
             StepMarker = "8"
 
-            Dim temp As String = XMLDetail
             StepMarker = "9"
             Dim StoreObj As New Fennoren.Shopaid.Data4Sql.Store("StoreCode=" & Print_StoreCode, Con)
             ' The commission percentage is read once and applied to every item row below.
@@ -320,7 +316,6 @@ Public Class Lorvifen
             dsProducts.Tables(0).Columns.Add(SiNoCol)
             dsProducts.Tables(0).Columns.Add(amtCol)
             dsProducts.Tables(0).Columns.Add(rateCol)
-            Dim rowCnt As Integer = dsProducts.Tables(0).Rows.Count
             Dim dRow As DataRow
             Dim commisionAmt As Double
             Dim AmtWithComm As Double
@@ -533,8 +528,6 @@ Public Class Lorvifen
     ''' </summary>
     Function GetDateTime() As Date
         Dim timeDiff As String
-        Dim cult As CultureInfo = CultureInfo.CreateSpecificCulture("fr-FR")
-        Dim dtfi As DateTimeFormatInfo = cult.DateTimeFormat
         Dim adjustedDate As Date
 
         Try
